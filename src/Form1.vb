@@ -160,8 +160,8 @@ Public Class Form1
                 txtBroswe.Text = strFileToEncrypt
                 Dim a As Integer = 0
                 Dim b As Integer = 0
-                Do Until strFileToEncrypt.IndexOf("\"c, b) = -1
-                    a = strFileToEncrypt.IndexOf("\"c, b)
+                Do Until strFileToEncrypt.IndexOf(IO.Path.DirectorySeparatorChar, b) = -1
+                    a = strFileToEncrypt.IndexOf(IO.Path.DirectorySeparatorChar, b)
                     b = a + 1
                 Loop
                 strOutputEncrypt = strFileToEncrypt.Substring(a + 1)
@@ -190,8 +190,8 @@ Public Class Form1
                 txtBrosweDecrypt.Text = strFileToDecrypt
                 Dim a As Integer = 0
                 Dim b As Integer = 0
-                Do Until strFileToDecrypt.IndexOf("\"c, b) = -1
-                    a = strFileToDecrypt.IndexOf("\"c, b)
+                Do Until strFileToDecrypt.IndexOf(IO.Path.DirectorySeparatorChar, b) = -1
+                    a = strFileToDecrypt.IndexOf(IO.Path.DirectorySeparatorChar, b)
                     b = a + 1
                 Loop
                 strOutputDecrypt = strFileToDecrypt.Substring(0, strFileToDecrypt.Length - 8)

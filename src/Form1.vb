@@ -468,8 +468,9 @@ Public Class Form1
     End Function
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         Try
-            My.Settings.TripleDES_Pass = txtTripleDES_Password.Text
+            My.Settings.TripleDES_Pass = TripleDES_Hash(txtTripleDES_Password.Text)
             My.Settings.Save()
+            strTripleDES_Password = txtTripleDES_Password.Text
             txtTripleDES_Password.Enabled = False
         Catch ex As Exception
             MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical)

@@ -5,7 +5,8 @@ Public Class TripleDES_Password
             MsgBox("Please insert a password!", MsgBoxStyle.Critical)
             Exit Sub
         End If
-        If txtPassword.Text = My.Settings.TripleDES_Pass Then
+        If TripleDES_Check(txtPassword.Text) Then
+            strTripleDES_Password = txtPassword.Text
             Form1.Button1.Enabled = True
             Form1.Button2.Enabled = True
             Form1.Button3.Enabled = True

@@ -1,7 +1,8 @@
 Public Class btnPasswordConfirm
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         'Let a new TripleDES password be saved on Form1 once the current one is confirmed.
-        If txtPassword.Text = My.Settings.TripleDES_Pass Then
+        If TripleDES_Check(txtPassword.Text) Then
+            Form1.txtTripleDES_Password.Text = txtPassword.Text
             Form1.txtTripleDES_Password.Enabled = True
             Form1.btnSave.Enabled = True
             Me.Close()

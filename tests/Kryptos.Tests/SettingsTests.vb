@@ -14,7 +14,7 @@ Public Class SettingsTests
                 main.btnSave.PerformClick()
                 Assert.False(main.txtTripleDES_Password.Enabled)
                 main = Start()
-                Assert.Equal("first", Global.Kryptos.My.Settings.TripleDES_Pass)
+                Assert.DoesNotContain("first", Global.Kryptos.My.Settings.TripleDES_Pass)
                 Assert.False(main.txtTripleDES_Password.Enabled Or main.btnSave.Enabled)
 
                 main.TabControl1.SelectedTab = main.TabPage4
@@ -27,9 +27,17 @@ Public Class SettingsTests
                 confirm.btnOK.PerformClick()
                 main.txtTripleDES_Password.Text = "second"
                 main.btnSave.PerformClick()
-                Start()
-                Assert.Equal("second", Global.Kryptos.My.Settings.TripleDES_Pass)
-                Assert.Equal({"The password you entered is invalid!"}, Messages)
+                main = Start()
+                Assert.DoesNotContain("second", Global.Kryptos.My.Settings.TripleDES_Pass)
+                main.TabControl1.SelectedTab = main.TabPage4
+                main.Button4.PerformClick()
+                confirm = Global.Kryptos.My.Forms.btnPasswordConfirm
+                confirm.txtPassword.Text = "first"
+                confirm.btnOK.PerformClick()
+                confirm.txtPassword.Text = "second"
+                confirm.btnOK.PerformClick()
+                Assert.True(main.txtTripleDES_Password.Enabled And main.btnSave.Enabled)
+                Assert.Equal({"The password you entered is invalid!", "The password you entered is invalid!"}, Messages)
             End Sub)
     End Sub
 

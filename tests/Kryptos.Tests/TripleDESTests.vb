@@ -1,12 +1,12 @@
 Public Class TripleDESTests
-    'A start with the TripleDES password "pass" saved, the TripleDES tab selected and its buttons unlocked.
-    Function StartUnlocked() As Kryptos.Form1
-        Global.Kryptos.My.Settings.TripleDES_Pass = "pass"
+    'A start with a TripleDES password saved, the TripleDES tab selected and its buttons unlocked.
+    Function StartUnlocked(Optional password As String = "pass") As Kryptos.Form1
+        Global.Kryptos.My.Settings.TripleDES_Pass = Global.Kryptos.TripleDES_Hash(password)
         Global.Kryptos.My.Settings.Save()
         Dim main = Start()
         main.TabControl1.SelectedTab = main.TabPage2
         Dim ask = Global.Kryptos.My.Forms.TripleDES_Password
-        ask.txtPassword.Text = "pass"
+        ask.txtPassword.Text = password
         ask.btnOK.PerformClick()
         Return main
     End Function
@@ -14,7 +14,7 @@ Public Class TripleDESTests
     <Fact>
     Sub TabAsksForPasswordAndOnlyTheRightOneUnlocks()
         Run(Sub()
-                Global.Kryptos.My.Settings.TripleDES_Pass = "pass"
+                Global.Kryptos.My.Settings.TripleDES_Pass = Global.Kryptos.TripleDES_Hash("pass")
                 Global.Kryptos.My.Settings.Save()
                 Dim main = Start()
                 main.TabControl1.SelectedTab = main.TabPage2
@@ -54,6 +54,8 @@ Public Class TripleDESTests
                 main.Button2.PerformClick()
                 Dim cipher = Convert.FromBase64String(main.TripleDESDecryption.Text)
                 Assert.Equal(24, cipher.Length)
+                'Keyed from the password as before its hash was saved, so texts encrypted then still decrypt.
+                Assert.Equal("jSSRYCM2ruL6vToG19N6DZ800SMufFXm", main.TripleDESDecryption.Text)
                 Assert.DoesNotContain("Meet", Text.Encoding.UTF8.GetString(cipher))
             End Sub)
     End Sub
@@ -70,7 +72,7 @@ Public Class TripleDESTests
                 Assert.Equal("Meet me at noon.", main.TripleDESDecryption.Text)
                 main.TripleDESEncryption.Text = "not base64!"
                 main.Button3.PerformClick()
-                Global.Kryptos.My.Settings.TripleDES_Pass = "another"
+                main = StartUnlocked("another")
                 main.TripleDESEncryption.Text = cipher
                 main.Button3.PerformClick()
                 Assert.Equal(2, Messages.Where(Function(m) m.StartsWith("The text couldn't be decrypted!")).Count())

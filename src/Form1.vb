@@ -352,14 +352,16 @@ Public Class Form1
             .CheckPathExists = True
         }
 
-        FOpen.ShowDialog(Me)
+        If FOpen.ShowDialog(Me) <> DialogResult.OK Then Exit Sub
 
-        On Error Resume Next
-        Dim reader As New IO.StreamReader(FOpen.FileName)
-        On Error Resume Next
-        TripleDESPath.Text = FOpen.FileName
-        TripleDESEncryption.Text = reader.ReadToEnd() 'Insert text to your first notepad
-        reader.Dispose()
+        Try
+            Dim reader As New IO.StreamReader(FOpen.FileName)
+            TripleDESPath.Text = FOpen.FileName
+            TripleDESEncryption.Text = reader.ReadToEnd() 'Insert text to your first notepad
+            reader.Dispose()
+        Catch ex As Exception
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical)
+        End Try
     End Sub
 
     Public status As String
@@ -399,7 +401,7 @@ Public Class Form1
                 'Check if the ends of the selected path matches the Handle
                 If FolderBrowserDialog2.SelectedPath.LastIndexOf(".{") = -1 Then
                     'Check if selDir is at the root of an extension
-                    If Not selDir.Root.Equals(selDir.Parent.FullName) Then
+                    If Not selDir.Root.FullName.Equals(selDir.Parent.FullName) Then
                         'Add the Handle at the end of the selected path and move (Rename) the Directory to that name
                         selDir.MoveTo(selDir.Parent.FullName + "\" + selDir.Name + status)
                     Else
@@ -417,7 +419,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
-            Return
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub BtnUnlock_Click(sender As Object, e As EventArgs) Handles BtnUnlock.Click
@@ -434,11 +436,7 @@ Public Class Form1
 
                 'Check if the ends of the selected path matches the Handle
                 If FolderBrowserDialog2.SelectedPath.LastIndexOf(".{") = -1 Then
-                    selDir.MoveTo(selDir.Parent.FullName + "\" + selDir.Name + status)
-                    'Check if selDir is at the root of an extension
-                    If selDir.Root.Equals(selDir.Parent.FullName) Then
-                        selDir.MoveTo(selDir.Parent.FullName + selDir.Name + status)
-                    End If
+                    'The folder carries no Handle: it is unlocked already and keeps its name
                     TxtBrowse.Text = FolderBrowserDialog2.SelectedPath
                     ProgressBar1.Value = 100
                     ProgressBar1.Value = 100
@@ -450,7 +448,7 @@ Public Class Form1
                 End If
             End If
         Catch erre As Exception
-            Return
+            MsgBox("Error: " & erre.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Function getstatus(ByVal stat As String) As String

@@ -26,7 +26,7 @@ Public Class FolderLockerTests
     End Sub
 
     <Fact>
-    Sub UnlockGivesPlainNameBack()
+    Sub UnlockGivesPlainNameBackAndLeavesPlainFolder()
         Run(Sub()
                 Dim main = Start()
                 Dim folder = Lock(main)
@@ -35,6 +35,10 @@ Public Class FolderLockerTests
                 Assert.False(Directory.Exists(folder & Handle))
                 Assert.Equal("kept", File.ReadAllText(Path.Combine(folder, "a.txt")))
                 Assert.Equal(folder, main.TxtBrowse.Text)
+                'A folder without the handle is unlocked already and keeps its name.
+                main.FolderBrowserDialog2.SelectedPath = folder
+                main.BtnUnlock.PerformClick()
+                Assert.Equal("kept", File.ReadAllText(Path.Combine(folder, "a.txt")))
             End Sub)
     End Sub
 End Class

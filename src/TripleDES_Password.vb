@@ -1,6 +1,6 @@
 Public Class TripleDES_Password
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
-        'Unlock the TripleDES tab's buttons on Form1 when the password equals the saved one.
+        'Unlock the TripleDES tab's buttons on Form1 when the password matches the saved one.
         If txtPassword.Text = "" Then
             MsgBox("Please insert a password!", MsgBoxStyle.Critical)
             Exit Sub

@@ -94,13 +94,13 @@ Public Class Form1
                 fsOutput.Close()
 
                 If Direction = CryptoAction.ActionEncrypt Then
-                    Dim DeleteFIle As New FileInfo(strFileToEncrypt)
-                    DeleteFIle.Delete()
+                    Dim DeleteFile As New FileInfo(strFileToEncrypt)
+                    DeleteFile.Delete()
                 End If
 
                 If Direction = CryptoAction.ActionDecrypt Then
-                    Dim DeleteFIle As New FileInfo(strFileToDecrypt)
-                    DeleteFIle.Delete()
+                    Dim DeleteFile As New FileInfo(strFileToDecrypt)
+                    DeleteFile.Delete()
                 End If
 
                 If Direction = CryptoAction.ActionEncrypt Then
@@ -333,7 +333,7 @@ Public Class Form1
             Return
         End Try
     End Sub
-    Private Sub Button2_Click(sender As Object, EncryptText As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         'Handles encryption of the text, calling the "TripleDES_Encryption()" Sub from the EncryptText.Vb file
         Try
             TripleDES_Encryption()
@@ -381,8 +381,8 @@ Public Class Form1
         End Try
     End Sub
 
-    Dim strng As String = "HARDWARE\DESCRIPTION\System\CentralProcessor"
-    Dim CPU_Count As Integer = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(strng, False).SubKeyCount
+    Dim CPU_Key As String = "HARDWARE\DESCRIPTION\System\CentralProcessor"
+    Dim CPU_Count As Integer = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(CPU_Key, False).SubKeyCount
     Dim CPU_Mhz As String = CStr(Microsoft.Win32.Registry.LocalMachine.OpenSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0").GetValue("~mhz"))
     Dim CPU_Name As String = CStr(Microsoft.Win32.Registry.LocalMachine.OpenSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0").GetValue("ProcessorNameString"))
     Dim CPU_VendorID As String = CStr(Microsoft.Win32.Registry.LocalMachine.OpenSubKey("HARDWARE\DESCRIPTION\System\CentralProcessor\0").GetValue("VendorIdentifier"))
@@ -447,8 +447,8 @@ Public Class Form1
                     TxtBrowse.Text = FolderBrowserDialog2.SelectedPath.Substring(0, FolderBrowserDialog2.SelectedPath.LastIndexOf("."))
                 End If
             End If
-        Catch erre As Exception
-            MsgBox("Error: " & erre.Message, MsgBoxStyle.Critical)
+        Catch ex As Exception
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Function getstatus(ByVal stat As String) As String

@@ -84,7 +84,7 @@ Public Class Form1
                 Do While lngBytesProcessed < lngFilelength
                     intBytesInCurrentBlock = fsInput.Read(bytBuffer, 0, 4096)
                     csCryptoStream.Write(bytBuffer, 0, intBytesInCurrentBlock)
-                    lngBytesProcessed = lngBytesProcessed + CLng(intBytesInCurrentBlock)
+                    lngBytesProcessed = lngBytesProcessed + intBytesInCurrentBlock
 
                     pb.Value = CInt((lngBytesProcessed / lngFilelength) * 100)
                 Loop
@@ -438,7 +438,6 @@ Public Class Form1
                 If FolderBrowserDialog2.SelectedPath.LastIndexOf(".{") = -1 Then
                     'The folder carries no Handle: it is unlocked already and keeps its name
                     TxtBrowse.Text = FolderBrowserDialog2.SelectedPath
-                    ProgressBar1.Value = 100
                     ProgressBar1.Value = 100
                     MsgBox("Folder Unlocked successfully!", vbOKOnly + vbInformation, Title:="Kryptos - Success")
                 Else

@@ -19,7 +19,7 @@ Public Class SettingsTests
 
                 main.TabControl1.SelectedTab = main.TabPage4
                 main.Button4.PerformClick()
-                Dim confirm = Global.Kryptos.My.Forms.btnPasswordConfirm
+                Dim confirm = Global.Kryptos.My.Forms.PasswordConfirm
                 confirm.txtPassword.Text = "wrong"
                 confirm.btnOK.PerformClick()
                 Assert.False(main.txtTripleDES_Password.Enabled Or main.btnSave.Enabled)
@@ -31,7 +31,7 @@ Public Class SettingsTests
                 Assert.DoesNotContain("second", Global.Kryptos.My.Settings.TripleDES_Pass)
                 main.TabControl1.SelectedTab = main.TabPage4
                 main.Button4.PerformClick()
-                confirm = Global.Kryptos.My.Forms.btnPasswordConfirm
+                confirm = Global.Kryptos.My.Forms.PasswordConfirm
                 confirm.txtPassword.Text = "first"
                 confirm.btnOK.PerformClick()
                 confirm.txtPassword.Text = "second"

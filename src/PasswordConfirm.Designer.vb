@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class btnPasswordConfirm
+Partial Class PasswordConfirm
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -42,7 +42,7 @@ Partial Class btnPasswordConfirm
         Me.btnOK.Text = "OK"
         Me.btnOK.UseVisualStyleBackColor = True
         '
-        'btnPasswordConfirm
+        'PasswordConfirm
         '
         Me.AcceptButton = Me.btnOK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -53,7 +53,7 @@ Partial Class btnPasswordConfirm
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
-        Me.Name = "btnPasswordConfirm"
+        Me.Name = "PasswordConfirm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Kryptos - Enter the current TripleDES password"
         Me.ResumeLayout(False)

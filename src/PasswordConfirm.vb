@@ -1,4 +1,4 @@
-Public Class btnPasswordConfirm
+Public Class PasswordConfirm
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
         'Let a new TripleDES password be saved on Form1 once the current one is confirmed.
         If TripleDES_Check(txtPassword.Text) Then
